@@ -148,6 +148,10 @@ Public Class Main
         txtHeaderColor.Text = "#FF8000"
         txtBorderColor.Text = "#000000"
         txtBgColor.Text = "#FFFFFF"
+        rdoErrorMessage.Checked = True
+        txtErrorMessage.Text = "Invalid username and/or password."
+        txtErrorURL.Text = ""
+        chkResetButton.Checked = True
 
         lblLogin.BackColor = Color.FromArgb(255, 128, 0)
         pnlBg.BackColor = Color.White
