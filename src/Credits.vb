@@ -21,7 +21,7 @@ Public Class Credits
         pInfo.UseShellExecute = True
         pInfo.FileName = "http://www.pritelinsoftware.com/"
 
-        Process.Start(pInfo)
+        General.OpenWebPage(pInfo)
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

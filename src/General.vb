@@ -113,4 +113,16 @@ Module General
             Return False
         End If
     End Function
+
+    ''' <summary>
+    ''' Opens a web page in the default browser. Mono's shell execution doesn't hand a URL on to
+    ''' the desktop ("Cannot find the specified file"), so xdg-open is asked then.
+    ''' </summary>
+    Public Sub OpenWebPage(ByVal startInfo As ProcessStartInfo)
+        Try
+            Process.Start(startInfo)
+        Catch ex As System.ComponentModel.Win32Exception
+            Process.Start("xdg-open", startInfo.FileName)
+        End Try
+    End Sub
 End Module

@@ -17,7 +17,7 @@ Public Class Register
         ' Shell execution lets the URL open in the default browser.
         startInfo.UseShellExecute = True
         startInfo.FileName = "http://www.belsano.com/"
-        Process.Start(startInfo)
+        General.OpenWebPage(startInfo)
     End Sub
 
     Private Sub btnValidate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnValidate.Click

@@ -24,7 +24,7 @@ Public Class Updates
         pInfo.UseShellExecute = True
         pInfo.FileName = "http://www.pritelinsoftware.com/"
 
-        Process.Start(pInfo)
+        General.OpenWebPage(pInfo)
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
