@@ -65,8 +65,7 @@ Public Class Save
             onError = "location.href = " & Quote(Main.txtErrorURL.Text) & ";"
         End If
 
-        Return "<!DOCTYPE html>" & vbLf & "<html><head><meta charset='utf-8'><title>" & Html(Main.txtLabel.Text) & "</title></head><body>" & vbLf & _
-            LoginBox("onsubmit='return login(this)'", "display:none") & vbLf & _
+        Return LoginPage("onsubmit='return login(this)'", "display:none", _
             "<script>" & vbLf & _
             "var users = {" & users & "};" & vbLf & _
             "var page = '" & General.StrToHex(content) & "';" & vbLf & _
@@ -82,7 +81,7 @@ Public Class Save
             "  document.open(); document.write(new TextDecoder('windows-1252').decode(bytes).replace(/\u201A/g, '\u00E9')); document.close();" & vbLf & _
             "  return false;" & vbLf & _
             "}" & vbLf & _
-            "</script></body></html>" & vbLf
+            "</script>")
     End Function
 
     ''' <summary>
@@ -109,9 +108,7 @@ Public Class Save
             "}" & vbLf & _
             "if (!isset($_SESSION['pfb_username'])) {" & vbLf & _
             onError & _
-            "?><!DOCTYPE html>" & vbLf & "<html><head><meta charset='utf-8'><title>" & Html(Main.txtLabel.Text) & "</title></head><body>" & vbLf & _
-            LoginBox("", "<?php if (!$failed) echo 'display:none'; ?>") & vbLf & _
-            "</body></html>" & vbLf & _
+            "?>" & LoginPage("", "<?php if (!$failed) echo 'display:none'; ?>", "") & _
             "<?php" & vbLf & _
             "    exit;" & vbLf & _
             "}" & vbLf & _
@@ -119,22 +116,25 @@ Public Class Save
     End Function
 
     ''' <summary>
-    ''' The login box of the preview of step 4: header bar, border and background colours, the
-    ''' fields, the Reset button while chkResetButton is checked, and the error message.
+    ''' The page with the login box of the preview of step 4: header bar, border and background
+    ''' colours, the fields, the Reset button while chkResetButton is checked, and the error
+    ''' message; the script, if any, follows the box.
     ''' </summary>
-    Private Function LoginBox(ByVal formAttributes As String, ByVal errorStyle As String) As String
+    Private Function LoginPage(ByVal formAttributes As String, ByVal errorStyle As String, ByVal script As String) As String
         Dim reset As String = ""
         If Main.chkResetButton.Checked Then
             reset = "<input type='reset' value='Reset'> "
         End If
-        Return "<div style='width:296px;margin:80px auto;font:13px Tahoma,sans-serif;border:1px solid " & HexColor(Main.pnlBorder.BackColor) & ";background:" & HexColor(Main.pnlBg.BackColor) & "'>" & vbLf & _
+        Return "<!DOCTYPE html>" & vbLf & "<html><head><meta charset='utf-8'><title>" & Html(Main.txtLabel.Text) & "</title></head><body>" & vbLf & _
+            "<div style='width:296px;margin:80px auto;font:13px Tahoma,sans-serif;border:1px solid " & HexColor(Main.pnlBorder.BackColor) & ";background:" & HexColor(Main.pnlBg.BackColor) & "'>" & vbLf & _
             "<div style='padding:4px 5px;background:" & HexColor(Main.lblLogin.BackColor) & "'>" & Html(Main.txtLabel.Text) & "</div>" & vbLf & _
             "<form method='post' action='' " & formAttributes & " style='margin:10px'>" & vbLf & _
             "<p id='error' style='color:red;" & errorStyle & "'>" & Html(Main.txtErrorMessage.Text) & "</p>" & vbLf & _
             "<p>Username: <input name='username'></p>" & vbLf & _
             "<p>Password: <input name='password' type='password'></p>" & vbLf & _
             "<p style='text-align:right'>" & reset & "<input type='submit' value='Login'></p>" & vbLf & _
-            "</form></div>"
+            "</form></div>" & vbLf & _
+            script & "</body></html>" & vbLf
     End Function
 
     Private Function HexColor(ByVal value As Color) As String
