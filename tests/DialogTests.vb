@@ -170,9 +170,31 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub TheLicenceServerRefusesAndAnUnreachableOneThrows()
-        Assert.False(General.Guenine("Ann", "1234-5678"))
-        WithoutServer(Sub() Assert.ThrowsAny(Of Exception)(Function() General.Guenine("Ann", "1234-5678")))
+    Public Sub RegisterRefusesTheSerialOrTellsOfAnUnreachableServer()
+        OnUI(Sub()
+                 Fresh()
+                 Dim outcome As Func(Of String) = Function()
+                                                      Dim message As String = Nothing
+                                                      Using Answer(Sub(dialog)
+                                                                       Register.txtName.Text = "Ann"
+                                                                       Register.txtSerial.Text = "1234-5678"
+                                                                       Register.btnValidate.PerformClick()
+                                                                   End Sub,
+                                                                   Sub(box)
+                                                                       ' Mono's message box keeps its message in msgbox_text.
+                                                                       message = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+                                                                       box.Close()
+                                                                       Register.btnCancel.PerformClick()
+                                                                   End Sub)
+                                                          Main.toolBuy.PerformClick()
+                                                      End Using
+                                                      Return message & "|" & Register.txtName.Text & Register.txtSerial.Text
+                                                  End Function
+                 Assert.Equal("The name and serial number are invalid." & vbNewLine & "Please note that both fields are case sensitive.|", outcome())
+                 Assert.False(General.Software_Guenine)
+                 Assert.True(Main.toolBuy.Visible)
+                 WithoutServer(Sub() Assert.Equal("The server couldn't be reached. Please try again later.|", outcome()))
+             End Sub)
     End Sub
 
     <Fact>

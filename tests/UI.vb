@@ -36,6 +36,11 @@ Friend Module UI
             Return Password_Form_Builder.My.MyProject.Forms.Credits
         End Get
     End Property
+    Friend ReadOnly Property Register As Password_Form_Builder.Register
+        Get
+            Return Password_Form_Builder.My.MyProject.Forms.Register
+        End Get
+    End Property
     Friend ReadOnly Property Updates As Password_Form_Builder.Updates
         Get
             Return Password_Form_Builder.My.MyProject.Forms.Updates
