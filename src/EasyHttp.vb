@@ -21,7 +21,7 @@ Public Class EasyHttp
 
         If ContentType <> "" Then
             Request.ContentType = ContentType
-            Request.ContentLength = PostData.Length
+            Request.ContentLength = Text.Encoding.UTF8.GetByteCount(PostData)
 
         End If
 
@@ -30,7 +30,7 @@ Public Class EasyHttp
                 writer = New IO.StreamWriter(Request.GetRequestStream)
                 writer.Write(PostData)
             Catch ex As Exception
-
+                Throw
             Finally
                 If writer IsNot Nothing Then
                     writer.Close()
@@ -45,10 +45,13 @@ Public Class EasyHttp
 
         Catch wex As WebException
             ' Get HTML content from error response
+            If wex.Response Is Nothing Then Throw
             webReader = New IO.StreamReader(wex.Response.GetResponseStream)
             Throw New Exception(webReader.ReadToEnd())
         Finally
-            webReader.Close()
+            If webReader IsNot Nothing Then
+                webReader.Close()
+            End If
         End Try
 
     End Function

@@ -173,10 +173,10 @@ Public Class DialogTests
     Public Sub RegisterRefusesTheSerialOrTellsOfAnUnreachableServer()
         OnUI(Sub()
                  Fresh()
-                 Dim outcome As Func(Of String) = Function()
+                 Dim outcome As Func(Of String, String) = Function(name)
                                                       Dim message As String = Nothing
                                                       Using Answer(Sub(dialog)
-                                                                       Register.txtName.Text = "Ann"
+                                                                       Register.txtName.Text = name
                                                                        Register.txtSerial.Text = "1234-5678"
                                                                        Register.btnValidate.PerformClick()
                                                                    End Sub,
@@ -190,10 +190,12 @@ Public Class DialogTests
                                                       End Using
                                                       Return message & "|" & Register.txtName.Text & Register.txtSerial.Text
                                                   End Function
-                 Assert.Equal("The name and serial number are invalid." & vbNewLine & "Please note that both fields are case sensitive.|", outcome())
+                 Assert.Equal("The name and serial number are invalid." & vbNewLine & "Please note that both fields are case sensitive.|", outcome("Ann"))
+                 ' A name beyond ASCII reaches the server whole.
+                 Assert.Equal("The name and serial number are invalid." & vbNewLine & "Please note that both fields are case sensitive.|", outcome("Zoé"))
                  Assert.False(General.Software_Guenine)
                  Assert.True(Main.toolBuy.Visible)
-                 WithoutServer(Sub() Assert.Equal("The server couldn't be reached. Please try again later.|", outcome()))
+                 WithoutServer(Sub() Assert.Equal("The server couldn't be reached. Please try again later.|", outcome("Ann")))
              End Sub)
     End Sub
 
