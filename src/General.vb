@@ -77,14 +77,14 @@ Module General
     End Sub
 
     Public Function GetHexColor(ByVal colorR As Integer, ByVal colorG As Integer, ByVal colorB As Integer)
-        Dim colorRight As String
+        Dim colorBlue As String
         Dim colorGreen As String
-        Dim colorLeft As String
+        Dim colorRed As String
 
         If Len(Hex(colorR)) = 1 Then
-            colorLeft = "0" & Hex(colorR)
+            colorRed = "0" & Hex(colorR)
         Else
-            colorLeft = Hex(colorR)
+            colorRed = Hex(colorR)
         End If
 
         If Len(Hex(colorG)) = 1 Then
@@ -94,12 +94,12 @@ Module General
         End If
 
         If Len(Hex(colorB)) = 1 Then
-            colorRight = "0" & Hex(colorB)
+            colorBlue = "0" & Hex(colorB)
         Else
-            colorRight = Hex(colorB)
+            colorBlue = Hex(colorB)
         End If
 
-        Return colorLeft & colorGreen & colorRight
+        Return colorRed & colorGreen & colorBlue
     End Function
 
     Public Function Guenine(ByVal strName As String, ByVal strSerial As String) As Boolean
