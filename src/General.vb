@@ -8,7 +8,6 @@ Module General
         Dim s As String = "                   azertyuiopqsdfghjklmwxcvbnAZERTYUIOPQSDFGHJKLMWXCVBN0123456789"
         Dim p As Integer = 1
         Dim v As Integer = 0
-        Dim w As Integer = 0
         For c As Integer = 0 To value.Length - 1
             v = s.IndexOf(value.Substring(c, 1))
             p += v * value.Length * c * v * c * c
@@ -38,8 +37,6 @@ Module General
     End Function
 
     Public Sub AddFolder(ByVal Path As String)
-        Dim FileName As String = ""
-        Dim FileFullPath As String = ""
         Dim IsExist As Boolean = False
 
         Dim di As New IO.DirectoryInfo(Path)
@@ -50,10 +47,7 @@ Module General
         'process files in current directory
         For Each fi As IO.FileInfo In di.GetFiles
             For Each item As ListViewItem In Main.listFiles.Items
-                FileName = fi.Name
-                FileFullPath = fi.FullName
-
-                If item.SubItems(1).Text = FileFullPath Then
+                If item.SubItems(1).Text = fi.FullName Then
                     IsExist = True
                 End If
             Next
