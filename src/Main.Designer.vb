@@ -107,7 +107,7 @@ Partial Class Main
         Me.Label14 = New System.Windows.Forms.Label()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.btn5Previous = New System.Windows.Forms.Button()
-        Me.btn6Next = New System.Windows.Forms.Button()
+        Me.btn5Next = New System.Windows.Forms.Button()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.Panel7 = New System.Windows.Forms.Panel()
         Me.PictureBox4 = New System.Windows.Forms.PictureBox()
@@ -932,7 +932,7 @@ Partial Class Main
         Me.pnlOptions.Controls.Add(Me.GroupBox2)
         Me.pnlOptions.Controls.Add(Me.GroupBox1)
         Me.pnlOptions.Controls.Add(Me.btn5Previous)
-        Me.pnlOptions.Controls.Add(Me.btn6Next)
+        Me.pnlOptions.Controls.Add(Me.btn5Next)
         Me.pnlOptions.Controls.Add(Me.Label20)
         Me.pnlOptions.Controls.Add(Me.Panel7)
         Me.pnlOptions.Location = New System.Drawing.Point(12, 52)
@@ -1043,15 +1043,15 @@ Partial Class Main
         Me.btn5Previous.Text = "Previous"
         Me.btn5Previous.UseVisualStyleBackColor = True
         '
-        'btn6Next
+        'btn5Next
         '
-        Me.btn6Next.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btn6Next.Location = New System.Drawing.Point(417, 370)
-        Me.btn6Next.Name = "btn6Next"
-        Me.btn6Next.Size = New System.Drawing.Size(59, 29)
-        Me.btn6Next.TabIndex = 5
-        Me.btn6Next.Text = "Save..."
-        Me.btn6Next.UseVisualStyleBackColor = True
+        Me.btn5Next.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn5Next.Location = New System.Drawing.Point(417, 370)
+        Me.btn5Next.Name = "btn5Next"
+        Me.btn5Next.Size = New System.Drawing.Size(59, 29)
+        Me.btn5Next.TabIndex = 5
+        Me.btn5Next.Text = "Save..."
+        Me.btn5Next.UseVisualStyleBackColor = True
         '
         'Label20
         '
@@ -1224,7 +1224,7 @@ Partial Class Main
     Friend WithEvents toolBuy As System.Windows.Forms.ToolStripButton
     Friend WithEvents pnlOptions As System.Windows.Forms.Panel
     Friend WithEvents btn5Previous As System.Windows.Forms.Button
-    Friend WithEvents btn6Next As System.Windows.Forms.Button
+    Friend WithEvents btn5Next As System.Windows.Forms.Button
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents Panel7 As System.Windows.Forms.Panel
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox

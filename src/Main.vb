@@ -330,7 +330,7 @@ Public Class Main
 
 
 
-    Private Sub btn6Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn6Next.Click
+    Private Sub btn5Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn5Next.Click
         Save.ShowDialog()
     End Sub
 

@@ -47,7 +47,7 @@ Public Class DialogTests
                          box.Close()
                          If Save.Visible Then Save.btnCancel.PerformClick()
                      End Sub)
-            Main.btn6Next.PerformClick()
+            Main.btn5Next.PerformClick()
         End Using
         Return title
     End Function
